@@ -94,7 +94,7 @@ Public Class Decibel
 
         dBm = 10 * Math.Log10(Pmw)
 
-        If (dBm < 0.01) Then
+        If (dBm <> 0 And Math.Abs(dBm) < 0.01) Then
             txtOutput4.Text = Format(dBm, "0.000E+00")
         Else
             txtOutput4.Text = Format(dBm, "###0.000")

@@ -40,7 +40,7 @@ Public Class TXOutput
 
         Dim PhaseAngle As Double
         PhaseAngle = Val(txtPhaseAngle.Text)
-        If PhaseAngle < 90 Or PhaseAngle > 180 Then
+        If PhaseAngle < 90 Or PhaseAngle >= 180 Then
             Exit Sub
         End If
 
@@ -79,7 +79,7 @@ Public Class TXOutput
         QL = (Rt * Qcoil) / (Rt + Qcoil)
 
         Dim Bandwidth As Double
-        Bandwidth = Freq / Rt
+        Bandwidth = Freq / QL
 
         Dim Eff As Double
         ' This reduces to QL / Rt; Rt = 10 and Qcoil = 100 give QL 9.09 and Eff 90.9%.

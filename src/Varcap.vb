@@ -29,6 +29,8 @@ Public Class Varcap
         ' Example: A=10, B=20, X=5, Y=50 gives Cs 19.40 and Cp 6.02.
         CA = -1 / 2 * ((-B * Y - B * X + A * Y + A * X - Math.Sqrt((-Y + X) * (X * B ^ 2 + X * A ^ 2 - 2 * X * A * B - 4 * B * Y * X + 4 * A * Y * X - B ^ 2 * Y + 2 * B * Y * A - A ^ 2 * Y))) / (-B + A + Y - X))
 
+        ' A negative parallel capacitance means no circuit gives this range, so it is rejected.
+        If A - (X * CA / (X + CA)) < 0 Then Exit Sub
         txtSeries.Text = Format(CA, "0.00")
         txtParallel.Text = Format(Math.Abs(A - (X * CA / (X + CA))), "0.00")
 

@@ -111,7 +111,7 @@ Public Class CalculatorTests
             f.txtQCoil.Text = "100"
             f.txtPhaseAngle.Text = "120"
             f.btnCalculate.PerformClick()
-            Assert.Equal({"367.55", "229.72", "1.378", "-43.30", "-69.28", "86.60", "3.9", "2.474", "96.1", "50.00", "200.00"},
+            Assert.Equal({"367.55", "229.72", "1.378", "-43.30", "-69.28", "86.60", "3.9", "2.574", "96.1", "50.00", "200.00"},
                          {f.txtC1.Text, f.txtC2.Text, f.txtL1.Text, f.txtC1R.Text, f.txtC2R.Text, f.txtL1R.Text,
                           f.txtQ.Text, f.txtBW.Text, f.txtEff.Text, f.txtRs.Text, f.txtRl.Text})
         End Using
@@ -128,7 +128,7 @@ Public Class CalculatorTests
             f.txtQCoil.Text = "100"
             f.txtPhaseAngle.Text = "120"
             f.btnCalculate.PerformClick()
-            Assert.Equal({"289.60", "338.82", "0.623", "-39.26", "-33.55", "54.77", "3.4", "3.968", "96.6", "0.34", "80.00", "50.00"},
+            Assert.Equal({"289.60", "338.82", "0.623", "-39.26", "-33.55", "54.77", "3.4", "4.108", "96.6", "0.34", "80.00", "50.00"},
                          {f.txtC1.Text, f.txtC2.Text, f.txtL1.Text, f.txtC1R.Text, f.txtC2R.Text, f.txtL1R.Text,
                           f.txtQ.Text, f.txtBW.Text, f.txtEff.Text, f.txtPd.Text, f.txtRs.Text, f.txtRl.Text})
         End Using

@@ -172,6 +172,13 @@ Public Class InputRuleTests
             f.btnCalculate.PerformClick()
             Assert.Equal("", f.txtSeries.Text)
             Assert.Equal("", f.txtParallel.Text)
+            ' 1 to 5 pF against 5 to 50 pF needs a negative parallel capacitor.
+            f.txtA.Text = "1"
+            f.txtB.Text = "5"
+            f.txtX.Text = "5"
+            f.btnCalculate.PerformClick()
+            Assert.Equal("", f.txtSeries.Text)
+            Assert.Equal("", f.txtParallel.Text)
         End Using
     End Sub
 End Class
