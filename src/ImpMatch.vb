@@ -36,8 +36,8 @@ Public Class ImpMatch
         'Convert angle to radians, compute C1, C2, L1
         Conv = pi / 180                                                 '* [deg->rad conversion factor = pi/180]
         Phi_rad = Phi * Conv
-        ' Phi is limited to 90 up to but not 180, where Sin is zero, so Cos is zero or negative
-        ' and the denominator stays below zero. For example, Rs=Rl=50 and Phi=90 give XC1=-50 and XL1=50.
+        ' Phi is limited to 90..180, so Cos is zero or negative and the denominator stays below
+        ' zero. For example, Rs=Rl=50 and Phi=90 give XC1=-50 and XL1=50.
         XC1 = (Rs * Rl * Math.Sin(Phi_rad)) / (Rl * Math.Cos(Phi_rad) - Math.Sqrt(Rs * Rl))
         ' Abs drops the negative sign. With vro in MHz, 1000000/(2*pi*MHz*Ohms) gives pF, so 10
         ' MHz and -50 Ohms give 318.31 pF.
