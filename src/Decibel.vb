@@ -102,7 +102,7 @@ Public Class Decibel
 
     End Sub
 
-    Private Sub btnCalculate5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate5.Click
+    Private Sub btnCalculate5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate5.Click
 
         Dim dBm As Double
         Dim Ohms As Double

@@ -30,7 +30,7 @@ Partial Class TurnsInductanceAircore
         Me.txtTurns = New System.Windows.Forms.TextBox()
         Me.lblTurns = New System.Windows.Forms.Label()
         Me.txtOutput = New System.Windows.Forms.TextBox()
-        Me.txtCalculate = New System.Windows.Forms.Button()
+        Me.btnCalculate = New System.Windows.Forms.Button()
         Me.lblNotes = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -102,14 +102,14 @@ Partial Class TurnsInductanceAircore
         Me.txtOutput.TabIndex = 7
         Me.txtOutput.TabStop = False
         '
-        'txtCalculate
+        'btnCalculate
         '
-        Me.txtCalculate.Location = New System.Drawing.Point(265, 4)
-        Me.txtCalculate.Name = "txtCalculate"
-        Me.txtCalculate.Size = New System.Drawing.Size(75, 23)
-        Me.txtCalculate.TabIndex = 3
-        Me.txtCalculate.Text = "Calculate"
-        Me.txtCalculate.UseVisualStyleBackColor = True
+        Me.btnCalculate.Location = New System.Drawing.Point(265, 4)
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.Size = New System.Drawing.Size(75, 23)
+        Me.btnCalculate.TabIndex = 3
+        Me.btnCalculate.Text = "Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = True
         '
         'lblNotes
         '
@@ -126,7 +126,7 @@ Partial Class TurnsInductanceAircore
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(352, 364)
         Me.Controls.Add(Me.lblNotes)
-        Me.Controls.Add(Me.txtCalculate)
+        Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.txtOutput)
         Me.Controls.Add(Me.lblTurns)
         Me.Controls.Add(Me.txtTurns)
@@ -152,6 +152,6 @@ Partial Class TurnsInductanceAircore
     Friend WithEvents txtTurns As System.Windows.Forms.TextBox
     Friend WithEvents lblTurns As System.Windows.Forms.Label
     Friend WithEvents txtOutput As System.Windows.Forms.TextBox
-    Friend WithEvents txtCalculate As System.Windows.Forms.Button
+    Friend WithEvents btnCalculate As System.Windows.Forms.Button
     Friend WithEvents lblNotes As System.Windows.Forms.Label
 End Class

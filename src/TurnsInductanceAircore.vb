@@ -4,7 +4,7 @@ Public Class TurnsInductanceAircore
         Me.Close()
     End Sub
 
-    Private Sub txtCalculate_Click(sender As System.Object, e As System.EventArgs) Handles txtCalculate.Click
+    Private Sub btnCalculate_Click(sender As System.Object, e As System.EventArgs) Handles btnCalculate.Click
         Dim Diameter As Double = Val(txtCoilDiameter.Text)
         Dim Turns As Integer = Val(txtTurns.Text)
         Dim WireWidth As Double = Val(txtWireWidth.Text)

@@ -25,7 +25,7 @@ Partial Class TurnsInductanceTorroid
         Me.btnBack = New System.Windows.Forms.Button()
         Me.txtALValue = New System.Windows.Forms.TextBox()
         Me.lblALValue = New System.Windows.Forms.Label()
-        Me.txtStartTurns = New System.Windows.Forms.TextBox()
+        Me.txtTurns = New System.Windows.Forms.TextBox()
         Me.lblTurns = New System.Windows.Forms.Label()
         Me.btnCalculate = New System.Windows.Forms.Button()
         Me.txtOutput = New System.Windows.Forms.TextBox()
@@ -57,12 +57,12 @@ Partial Class TurnsInductanceTorroid
         Me.lblALValue.TabIndex = 3
         Me.lblALValue.Text = "Al Value (uH/100)"
         '
-        'txtStartTurns
+        'txtTurns
         '
-        Me.txtStartTurns.Location = New System.Drawing.Point(113, 32)
-        Me.txtStartTurns.Name = "txtStartTurns"
-        Me.txtStartTurns.Size = New System.Drawing.Size(100, 20)
-        Me.txtStartTurns.TabIndex = 1
+        Me.txtTurns.Location = New System.Drawing.Point(113, 32)
+        Me.txtTurns.Name = "txtTurns"
+        Me.txtTurns.Size = New System.Drawing.Size(100, 20)
+        Me.txtTurns.TabIndex = 1
         '
         'lblTurns
         '
@@ -111,7 +111,7 @@ Partial Class TurnsInductanceTorroid
         Me.Controls.Add(Me.txtOutput)
         Me.Controls.Add(Me.btnCalculate)
         Me.Controls.Add(Me.lblTurns)
-        Me.Controls.Add(Me.txtStartTurns)
+        Me.Controls.Add(Me.txtTurns)
         Me.Controls.Add(Me.lblALValue)
         Me.Controls.Add(Me.txtALValue)
         Me.Controls.Add(Me.btnBack)
@@ -127,7 +127,7 @@ Partial Class TurnsInductanceTorroid
     Friend WithEvents btnBack As System.Windows.Forms.Button
     Friend WithEvents txtALValue As System.Windows.Forms.TextBox
     Friend WithEvents lblALValue As System.Windows.Forms.Label
-    Friend WithEvents txtStartTurns As System.Windows.Forms.TextBox
+    Friend WithEvents txtTurns As System.Windows.Forms.TextBox
     Friend WithEvents lblTurns As System.Windows.Forms.Label
     Friend WithEvents btnCalculate As System.Windows.Forms.Button
     Friend WithEvents txtOutput As System.Windows.Forms.TextBox

@@ -1,12 +1,12 @@
 Public Class TurnsInductanceTorroid
 
-    Private Sub BackButton_Click(sender As System.Object, e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(sender As System.Object, e As System.EventArgs) Handles btnBack.Click
         Me.Close()
     End Sub
 
     Private Sub btnCalculate_Click(sender As System.Object, e As System.EventArgs) Handles btnCalculate.Click
         Dim ALValue As Double = Val(txtALValue.Text)
-        Dim Turns As Integer = Val(txtStartTurns.Text)
+        Dim Turns As Integer = Val(txtTurns.Text)
         Dim i As Integer
         Dim Inductance As Double
         Dim textOut As String

@@ -190,7 +190,7 @@ Public Class CalculatorTests
             f.txtCoilDiameter.Text = "25.4"
             f.txtWireWidth.Text = "1"
             f.txtTurns.Text = "10"
-            f.txtCalculate.PerformClick()
+            f.btnCalculate.PerformClick()
             Dim rows As String() = f.txtOutput.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal(10, rows.Length)
             Assert.Equal(" 1 -> 0.060 uH   Coil Length=1.0 mm", rows(0))
@@ -203,7 +203,7 @@ Public Class CalculatorTests
         Using f As New TurnsInductanceTorroid()
             f.Show()
             f.txtALValue.Text = "100"
-            f.txtStartTurns.Text = "10"
+            f.txtTurns.Text = "10"
             f.btnCalculate.PerformClick()
             Dim rows As String() = f.txtOutput.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
             Assert.Equal(10, rows.Length)

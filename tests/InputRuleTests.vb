@@ -56,17 +56,17 @@ Public Class InputRuleTests
             f.txtCoilDiameter.Text = "25.4"
             f.txtWireWidth.Text = "1"
             f.txtTurns.Text = "1"
-            f.txtCalculate.PerformClick()
+            f.btnCalculate.PerformClick()
             f.txtTurns.Text = "ten"
-            f.txtCalculate.PerformClick()
+            f.btnCalculate.PerformClick()
             Assert.Equal(" 1 -> 0.060 uH   Coil Length=1.0 mm" & vbCrLf, f.txtOutput.Text)
         End Using
         Using f As New TurnsInductanceTorroid()
             f.Show()
             f.txtALValue.Text = "100"
-            f.txtStartTurns.Text = "1"
+            f.txtTurns.Text = "1"
             f.btnCalculate.PerformClick()
-            f.txtStartTurns.Text = ""
+            f.txtTurns.Text = ""
             f.btnCalculate.PerformClick()
             Assert.Equal(" 1 -> 0.010 uH" & vbCrLf, f.txtOutput.Text)
         End Using
