@@ -60,11 +60,10 @@ Public Class TXOutput
         ' display.
         C1 = Math.Abs(1000000 / (2 * Math.PI * Freq * X1))
 
+        Dim C2 As Double
         Dim X2 As Double
-        Dim Rp As Double
-        Rp = (Rs * Rl * Math.Sin(Phi)) / ((Rs * Math.Cos(Phi)) - Math.Sqrt(Rs * Rl))
-        ' X2 holds C2 in pF and Rp its reactance.
-        X2 = Math.Abs(1000000 / (2 * Math.PI * Freq * Rp))
+        X2 = (Rs * Rl * Math.Sin(Phi)) / ((Rs * Math.Cos(Phi)) - Math.Sqrt(Rs * Rl))
+        C2 = Math.Abs(1000000 / (2 * Math.PI * Freq * X2))
 
         Dim XL As Double
         XL = Math.Sqrt(Rs * Rl) * Math.Sin(Phi)
@@ -73,28 +72,28 @@ Public Class TXOutput
         ' Freq in MHz gives microhenries.
         L1 = XL / (2 * Math.PI * Freq)
 
-        Dim Rt As Double
+        Dim NetworkQ As Double
         Dim QL As Double
-        Rt = Math.Abs(Rs / X1 + Rl / Rp)
-        QL = (Rt * Qcoil) / (Rt + Qcoil)
+        NetworkQ = Math.Abs(Rs / X1 + Rl / X2)
+        QL = (NetworkQ * Qcoil) / (NetworkQ + Qcoil)
 
         Dim Bandwidth As Double
         Bandwidth = Freq / QL
 
         Dim Eff As Double
-        ' This reduces to QL / Rt; Rt = 10 and Qcoil = 100 give QL 9.09 and Eff 90.9%.
-        Eff = (XL / Rt) / (XL / QL) * 100
+        ' This reduces to QL / NetworkQ; NetworkQ = 10 and Qcoil = 100 give QL 9.09 and Eff 90.9%.
+        Eff = (XL / NetworkQ) / (XL / QL) * 100
 
         Dim Pl As Double
         Pl = Power - (Power * (Eff / 100))
 
         txtC1.Text = Format(C1, "###0.00")
-        txtC2.Text = Format(X2, "###0.00")
+        txtC2.Text = Format(C2, "###0.00")
         txtL1.Text = Format(L1, "###0.000")
         txtBW.Text = Format(Bandwidth, "###0.000")
         txtEff.Text = Format(Eff, "###0.0")
         txtC1R.Text = Format(X1, "###0.00")
-        txtC2R.Text = Format(Rp, "###0.00")
+        txtC2R.Text = Format(X2, "###0.00")
         txtL1R.Text = Format(XL, "###0.00")
         txtPd.Text = Format(Pl, "###0.00")
         txtRs.Text = Format(Rs, "###0.00")
