@@ -9,7 +9,7 @@ Public Class TankCapacitance
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
         ' Val gives 0 for blank or non-numeric text, so bad entries fall into the checks below.
-        Dim StartInductance As Double = Val(txtInductance.Text)
+        Dim Inductance As Double = Val(txtInductance.Text)
         Dim StartCapacitance As Double = Val(txtStartCapacitance.Text)
         Dim EndCapacitance As Double = Val(txtEndCapacitance.Text)
         Dim CapacitanceStep As Double = Val(txtCapacitanceStep.Text)
@@ -25,7 +25,7 @@ Public Class TankCapacitance
         End If
 
         ' No calculation unless valid inputs are entered
-        If StartInductance <= 0 Or StartCapacitance <= 0 Or EndCapacitance < 0 Then Exit Sub
+        If Inductance <= 0 Or StartCapacitance <= 0 Or EndCapacitance < 0 Then Exit Sub
 
         ' Output string variable
         Output = ""
@@ -33,7 +33,7 @@ Public Class TankCapacitance
         ' Loop to perform calculations
         For Capacitance = StartCapacitance To EndCapacitance + 0.0001 Step CapacitanceStep ' Add 0.0001 in to loop the loop for last iteration
             ' Units scale to henries and farads; 10 uH with 100 pF gives about 5.033 MHz.
-            Frequency = 1 / (2 * Math.PI * ((StartInductance * 10 ^ -6 * Capacitance * 10 ^ -12) ^ 0.5))
+            Frequency = 1 / (2 * Math.PI * ((Inductance * 10 ^ -6 * Capacitance * 10 ^ -12) ^ 0.5))
             Frequency = Frequency / 10 ^ 6
             Output = Output & Format(Capacitance, "####0.00") & " pF -> " & Format(Frequency, "####0.000") & " MHz" & vbCrLf
         Next

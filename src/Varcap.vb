@@ -11,7 +11,7 @@ Public Class Varcap
 
         Dim A As Double = Val(txtA.Text)    ' initial capacitance (need this value to be less than b)
         Dim B As Double = Val(txtB.Text)    ' final capacitance
-        Dim CA As Double                    ' constant A
+        Dim Cs As Double                    ' series capacitance
         Dim X As Double = Val(txtX.Text)    ' initial varicap cap
         Dim Y As Double = Val(txtY.Text)    ' final varicap cap
 
@@ -27,12 +27,12 @@ Public Class Varcap
         If Y - X <= B - A Then Exit Sub
 
         ' Example: A=10, B=20, X=5, Y=50 gives Cs 19.40 and Cp 6.02.
-        CA = -1 / 2 * ((-B * Y - B * X + A * Y + A * X - Math.Sqrt((-Y + X) * (X * B ^ 2 + X * A ^ 2 - 2 * X * A * B - 4 * B * Y * X + 4 * A * Y * X - B ^ 2 * Y + 2 * B * Y * A - A ^ 2 * Y))) / (-B + A + Y - X))
+        Cs = -1 / 2 * ((-B * Y - B * X + A * Y + A * X - Math.Sqrt((-Y + X) * (X * B ^ 2 + X * A ^ 2 - 2 * X * A * B - 4 * B * Y * X + 4 * A * Y * X - B ^ 2 * Y + 2 * B * Y * A - A ^ 2 * Y))) / (-B + A + Y - X))
 
         ' A negative parallel capacitance means no circuit gives this range, so it is rejected.
-        If A - (X * CA / (X + CA)) < 0 Then Exit Sub
-        txtSeries.Text = Format(CA, "0.00")
-        txtParallel.Text = Format(Math.Abs(A - (X * CA / (X + CA))), "0.00")
+        If A - (X * Cs / (X + Cs)) < 0 Then Exit Sub
+        txtSeries.Text = Format(Cs, "0.00")
+        txtParallel.Text = Format(Math.Abs(A - (X * Cs / (X + Cs))), "0.00")
 
     End Sub
 End Class
